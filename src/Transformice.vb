@@ -94,6 +94,8 @@ Public Class Transformice
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Loop = False
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Visible = False
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Dispose()
+            ' Mono's TabControl throws when it removes the page that holds the focus.
+            TabControl.Select()
             TabControl.TabPages.RemoveAt(TabControl.SelectedIndex)
             ' Selection always moves to the last tab, whichever tab was closed.
             TabControl.SelectTab(TabControl.TabPages.Count - 1)
@@ -323,6 +325,8 @@ Public Class Transformice
                 CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Loop = False
                 CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Visible = False
                 CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Dispose()
+                ' Mono's TabControl throws when it removes the page that holds the focus.
+                TabControl.Select()
                 TabControl.TabPages.RemoveAt(TabControl.SelectedIndex)
                 TabControl.SelectTab(TabControl.TabPages.Count - 1)
                 Int = Int - 1

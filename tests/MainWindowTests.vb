@@ -42,10 +42,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub ForumsTabHoldsTheForum()
+    Public Sub ForumsTabHoldsTheForumAndCloses()
         Main.ForumsToolStripMenuItem.PerformClick()
         Assert.Equal({"Right Click Me", "Forums"}, TabTexts(Main))
         Assert.Equal("http://www.transformice.com/forum/ChargeurJessica.swf", Player(Main).Movie)
+        ' The forum tab leaves the focus on its page: closing it must not throw.
+        Main.CloseToolStripMenuItem.PerformClick()
+        Assert.Equal({"Right Click Me"}, TabTexts(Main))
+        Assert.Equal(0, Main.TabControl.SelectedIndex)
     End Sub
 
     <Fact>
