@@ -23,7 +23,9 @@ Public Class Transformice
     ''' memory only until the Flash movies use it again.
     ''' </summary>
     Public Sub Light()
-        EmptyWorkingSet(Process.GetCurrentProcess().Handle)
+        Using Current As Process = Process.GetCurrentProcess()
+            EmptyWorkingSet(Current.Handle)
+        End Using
     End Sub
     ''' <summary>
     ''' Runs every 10000 ms, so after a rename or a tab switch the caption can lag for up to ten
@@ -94,9 +96,11 @@ Public Class Transformice
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Loop = False
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Visible = False
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Dispose()
+            Dim Closed As TabPage = TabControl.SelectedTab
             ' Mono's TabControl throws when it removes the page that holds the focus.
             TabControl.Select()
             TabControl.TabPages.RemoveAt(TabControl.SelectedIndex)
+            Closed.Dispose()
             ' Selection always moves to the last tab, whichever tab was closed.
             TabControl.SelectTab(TabControl.TabPages.Count - 1)
             ' Keeps Int equal to the new tab count.
@@ -325,9 +329,11 @@ Public Class Transformice
                 CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Loop = False
                 CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Visible = False
                 CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Dispose()
+                Dim Closed As TabPage = TabControl.SelectedTab
                 ' Mono's TabControl throws when it removes the page that holds the focus.
                 TabControl.Select()
                 TabControl.TabPages.RemoveAt(TabControl.SelectedIndex)
+                Closed.Dispose()
                 TabControl.SelectTab(TabControl.TabPages.Count - 1)
                 Int = Int - 1
             End If
