@@ -9,6 +9,7 @@ Public Class Screenshot
         Dim shot As New Bitmap(bound.Width, bound.Height, PixelFormat.Format32bppArgb)
         Dim screenGraph As Graphics = Graphics.FromImage(shot)
         screenGraph.CopyFromScreen(bound.X, bound.Y, 0, 0, bound.Size, CopyPixelOperation.SourceCopy)
+        screenGraph.Dispose()
         ScreenImage.Image = shot
     End Sub
     Private Sub SaveButton_Click(sender As System.Object, e As System.EventArgs) Handles SaveButton.Click
@@ -18,8 +19,14 @@ Public Class Screenshot
         save.Filter = "PNG (*.png)|*.png|JPEG (*.jpeg)|*.jpeg|BMP (*.bmp)|*.bmp|" & _
                    "All Files (*.*)|*.*"
         If (save.ShowDialog = DialogResult.OK) Then
-            ' Written as PNG whatever filter or extension was picked, as the hotkey does.
-            ScreenImage.Image.Save(save.FileName, ImageFormat.Png)
+            ' As the hotkey does: the extension picks the format, and a failure is shown.
+            Dim extension As String = LCase(IO.Path.GetExtension(save.FileName))
+            Try
+                ScreenImage.Image.Save(save.FileName, If(extension = ".jpeg", ImageFormat.Jpeg, If(extension = ".bmp", ImageFormat.Bmp, ImageFormat.Png)))
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
+        save.Dispose()
     End Sub
 End Class

@@ -459,6 +459,7 @@ Public Class Transformice
             Dim screenshot As New Bitmap(bound.Width, bound.Height, PixelFormat.Format32bppArgb)
             Dim screenGraph As Graphics = Graphics.FromImage(screenshot)
             screenGraph.CopyFromScreen(bound.X, bound.Y, 0, 0, bound.Size, CopyPixelOperation.SourceCopy)
+            screenGraph.Dispose()
             Dim save As New SaveFileDialog
             Try
                 save.Title = "Save Amazing Screenie"
@@ -467,10 +468,15 @@ Public Class Transformice
                 save.Filter = "PNG (*.png)|*.png|JPEG (*.jpeg)|*.jpeg|BMP (*.bmp)|*.bmp|" & _
                            "All Files (*.*)|*.*"
                 If (save.ShowDialog = DialogResult.OK) Then
-                    ' The image is written as PNG whatever filter or extension the user picked.
-                    screenshot.Save(save.FileName, ImageFormat.Png)
+                    ' The file name's extension picks the format: .jpeg or .bmp, else PNG.
+                    Dim extension As String = LCase(IO.Path.GetExtension(save.FileName))
+                    screenshot.Save(save.FileName, If(extension = ".jpeg", ImageFormat.Jpeg, If(extension = ".bmp", ImageFormat.Bmp, ImageFormat.Png)))
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message)
+            Finally
+                save.Dispose()
+                screenshot.Dispose()
             End Try
         End If
     End Sub
