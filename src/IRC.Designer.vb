@@ -22,25 +22,25 @@ Partial Class IRC
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.AiErSi = New System.Windows.Forms.WebBrowser()
+        Me.IRCChat = New System.Windows.Forms.WebBrowser()
         Me.SuspendLayout()
         '
-        'AiErSi
+        'IRCChat
         '
-        Me.AiErSi.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.AiErSi.Location = New System.Drawing.Point(0, 0)
-        Me.AiErSi.MinimumSize = New System.Drawing.Size(20, 20)
-        Me.AiErSi.Name = "AiErSi"
-        Me.AiErSi.Size = New System.Drawing.Size(784, 562)
-        Me.AiErSi.TabIndex = 0
-        Me.AiErSi.Url = New System.Uri("http://irc.lc/rizon/transformice", System.UriKind.Absolute)
+        Me.IRCChat.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.IRCChat.Location = New System.Drawing.Point(0, 0)
+        Me.IRCChat.MinimumSize = New System.Drawing.Size(20, 20)
+        Me.IRCChat.Name = "IRCChat"
+        Me.IRCChat.Size = New System.Drawing.Size(784, 562)
+        Me.IRCChat.TabIndex = 0
+        Me.IRCChat.Url = New System.Uri("http://irc.lc/rizon/transformice", System.UriKind.Absolute)
         '
         'IRC
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 562)
-        Me.Controls.Add(Me.AiErSi)
+        Me.Controls.Add(Me.IRCChat)
         Me.Name = "IRC"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -48,5 +48,5 @@ Partial Class IRC
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents AiErSi As System.Windows.Forms.WebBrowser
+    Friend WithEvents IRCChat As System.Windows.Forms.WebBrowser
 End Class
