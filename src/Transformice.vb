@@ -6,10 +6,10 @@ Public Class Transformice
     ''' <summary>
     ''' Index of the next tab to select. It is raised by one after each tab is added and lowered by
     ''' one after each close, so it stays equal to TabPages.Count. Code that adds or removes tab
-    ''' pages some other way must adjust it too, or SelectTab(Int) will pick the wrong page or go
-    ''' out of range.
+    ''' pages some other way must adjust it too, or SelectTab(NextTabIndex) will pick the wrong page
+    ''' or go out of range.
     ''' </summary>
-    Public Int As Integer
+    Public NextTabIndex As Integer
     Public Declare Function EmptyWorkingSet Lib "psapi.dll" (ByVal hwProc As IntPtr) As Integer
     ''' <summary>
     ''' The Keys value is passed as the virtual-key code. A nonzero result means the key is down now
@@ -43,12 +43,12 @@ Public Class Transformice
         Hotkeys.Enabled = My.Settings.HotkeysOnOff
         Dim TFM As New AxShockwaveFlash
         TabControl.TabPages.Add("Right Click Me")
-        ' Int is 0 here, so this selects the page just added.
-        TabControl.SelectTab(Int)
+        ' NextTabIndex is 0 here, so this selects the page just added.
+        TabControl.SelectTab(NextTabIndex)
         TFM.Name = "Transformice"
         TFM.Dock = DockStyle.Fill
         TabControl.SelectedTab.Controls.Add(TFM)
-        Int = Int + 1
+        NextTabIndex = NextTabIndex + 1
         TFM.Movie = "http://www.transformice.com/TransformiceChargeur.swf"
         ' Focus goes to the movie, then the page, then the movie again, so keyboard input ends on
         ' the Flash control. Hotkeyer turns hotkeys off whenever this control is not focused.
@@ -69,12 +69,12 @@ Public Class Transformice
     Private Sub AddToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AddToolStripMenuItem.Click
         Dim TFM As New AxShockwaveFlash
         TabControl.TabPages.Add("Transformice")
-        ' This only lands on the new page while Int equals the old page count.
-        TabControl.SelectTab(Int)
+        ' This only lands on the new page while NextTabIndex equals the old page count.
+        TabControl.SelectTab(NextTabIndex)
         TFM.Name = "Transformice"
         TFM.Dock = DockStyle.Fill
         TabControl.SelectedTab.Controls.Add(TFM)
-        Int = Int + 1
+        NextTabIndex = NextTabIndex + 1
         TFM.Movie = "http://www.transformice.com/TransformiceChargeur.swf"
         CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Select()
         TabControl.SelectedTab.Select()
@@ -103,8 +103,8 @@ Public Class Transformice
             Closed.Dispose()
             ' Selection always moves to the last tab, whichever tab was closed.
             TabControl.SelectTab(TabControl.TabPages.Count - 1)
-            ' Keeps Int equal to the new tab count.
-            Int = Int - 1
+            ' Keeps NextTabIndex equal to the new tab count.
+            NextTabIndex = NextTabIndex - 1
         End If
         Light()
     End Sub
@@ -132,11 +132,11 @@ Public Class Transformice
     Private Sub ForumsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ForumsToolStripMenuItem.Click
         Dim Forum As New AxShockwaveFlash
         TabControl.TabPages.Add("Forums")
-        TabControl.SelectTab(Int)
+        TabControl.SelectTab(NextTabIndex)
         Forum.Name = "Forums"
         Forum.Dock = DockStyle.Fill
         TabControl.SelectedTab.Controls.Add(Forum)
-        Int = Int + 1
+        NextTabIndex = NextTabIndex + 1
         Forum.Movie = "http://www.transformice.com/forum/ChargeurJessica.swf"
         TabControl.SelectedTab.Select()
         Light()
@@ -153,7 +153,7 @@ Public Class Transformice
         TabRename.Visible = True
     End Sub
     Private Sub NewWindowToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NewWindowToolStripMenuItem.Click
-        ' Each new window has its own tabs, its own Int counter and its own timers.
+        ' Each new window has its own tabs, its own NextTabIndex counter and its own timers.
         Dim Transformice As New Transformice
         Transformice.Show()
     End Sub
@@ -308,11 +308,11 @@ Public Class Transformice
             ' This path sets only the scale mode. Quality, align and menu stay at the control's
             ' own values, not the saved defaults.
             TabControl.TabPages.Add("Transformice")
-            TabControl.SelectTab(Int)
+            TabControl.SelectTab(NextTabIndex)
             TFM.Name = "Transformice"
             TFM.Dock = DockStyle.Fill
             TabControl.SelectedTab.Controls.Add(TFM)
-            Int = Int + 1
+            NextTabIndex = NextTabIndex + 1
             TFM.Movie = "http://www.transformice.com/TransformiceChargeur.swf"
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).CtlScale = "NoScale"
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Select()
@@ -335,7 +335,7 @@ Public Class Transformice
                 TabControl.TabPages.RemoveAt(TabControl.SelectedIndex)
                 Closed.Dispose()
                 TabControl.SelectTab(TabControl.TabPages.Count - 1)
-                Int = Int - 1
+                NextTabIndex = NextTabIndex - 1
             End If
             Light()
         End If
@@ -442,11 +442,11 @@ Public Class Transformice
         If F10 = True Then
             Dim Forum As New AxShockwaveFlash
             TabControl.TabPages.Add("Forums")
-            TabControl.SelectTab(Int)
+            TabControl.SelectTab(NextTabIndex)
             Forum.Name = "Forums"
             Forum.Dock = DockStyle.Fill
             TabControl.SelectedTab.Controls.Add(Forum)
-            Int = Int + 1
+            NextTabIndex = NextTabIndex + 1
             Forum.Movie = "http://www.transformice.com/forum/ChargeurJessica.swf"
             TabControl.SelectedTab.Select()
             CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Select()
@@ -546,11 +546,11 @@ Public Class Transformice
     Private Sub BouboumToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BouboumToolStripMenuItem.Click
         Dim TFM As New AxShockwaveFlash
         TabControl.TabPages.Add("Bouboum")
-        TabControl.SelectTab(Int)
+        TabControl.SelectTab(NextTabIndex)
         TFM.Name = "Bouboum"
         TFM.Dock = DockStyle.Fill
         TabControl.SelectedTab.Controls.Add(TFM)
-        Int = Int + 1
+        NextTabIndex = NextTabIndex + 1
         TFM.Movie = "http://bouboum.atelier801.com/ChargeurBouboum.swf"
         CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Select()
         TabControl.SelectedTab.Select()
@@ -564,11 +564,11 @@ Public Class Transformice
     Private Sub FortoresseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FortoresseToolStripMenuItem.Click
         Dim TFM As New AxShockwaveFlash
         TabControl.TabPages.Add("Fortoresse")
-        TabControl.SelectTab(Int)
+        TabControl.SelectTab(NextTabIndex)
         TFM.Name = "Fortoresse"
         TFM.Dock = DockStyle.Fill
         TabControl.SelectedTab.Controls.Add(TFM)
-        Int = Int + 1
+        NextTabIndex = NextTabIndex + 1
         TFM.Movie = "http://fortoresse.com/ChargeurFortoresse.swf"
         CType(TabControl.SelectedTab.Controls(0), AxShockwaveFlash).Select()
         TabControl.SelectedTab.Select()
@@ -586,11 +586,11 @@ Public Class Transformice
         Else
             Dim TFM As New AxShockwaveFlash
             TabControl.TabPages.Add("Other")
-            TabControl.SelectTab(Int)
+            TabControl.SelectTab(NextTabIndex)
             TFM.Name = "Other"
             TFM.Dock = DockStyle.Fill
             TabControl.SelectedTab.Controls.Add(TFM)
-            Int = Int + 1
+            NextTabIndex = NextTabIndex + 1
             ' The configured link is loaded as-is. The tab is named "Other", and the control gets
             ' the same defaults as a game tab.
             TFM.Movie = My.Settings.Other

@@ -66,7 +66,7 @@ Public Class MainWindowTests
         Main.CloseToolStripMenuItem.PerformClick()
         Main.CloseToolStripMenuItem.PerformClick()
         Assert.Equal({"Transformice"}, TabTexts(Main))
-        ' The tab count and Int agree again: a new tab is added and selected.
+        ' The tab count and NextTabIndex agree again: a new tab is added and selected.
         Main.AddToolStripMenuItem.PerformClick()
         Assert.Equal(1, Main.TabControl.SelectedIndex)
     End Sub
