@@ -281,8 +281,8 @@ Public Class Transformice
     Private Sub BackgroundToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BackgroundToolStripMenuItem.Click
         ' Pixels of exactly this colour become see-through and click-through. Any other shade
         ' stays opaque.
-        Dim grass As System.Drawing.Color = System.Drawing.Color.FromArgb(106, 116, 149)
-        Me.TransparencyKey = grass
+        Dim background As System.Drawing.Color = System.Drawing.Color.FromArgb(106, 116, 149)
+        Me.TransparencyKey = background
         Light()
     End Sub
     Private Sub MiceToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MiceToolStripMenuItem.Click
@@ -453,8 +453,8 @@ Public Class Transformice
             Light()
         End If
         ' Captures only the primary screen, at its full bounds, whatever monitor the window is on.
-        Dim Read As Boolean = CBool(GetAsyncKeyState(Keys.Snapshot))
-        If Read = True Then
+        Dim PrintScreen As Boolean = CBool(GetAsyncKeyState(Keys.Snapshot))
+        If PrintScreen = True Then
             Dim bound As Rectangle = Screen.PrimaryScreen.Bounds
             Dim screenshot As New Bitmap(bound.Width, bound.Height, PixelFormat.Format32bppArgb)
             Dim screenGraph As Graphics = Graphics.FromImage(screenshot)
